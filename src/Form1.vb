@@ -2,6 +2,7 @@ Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Public Shared Sub Main()
+        System.Text.Encoding.RegisterProvider(System.Text.CodePagesEncodingProvider.Instance)
         System.Windows.Forms.Application.Run(New Form1())
     End Sub 'Main
 
