@@ -191,6 +191,7 @@ Public Class Form1
 
     Private Sub FileToTxtBox(ByVal filename As String, ByVal TextBoxName As Object, ByVal TxBx3 As Boolean)
         TextBoxName.Text = ""
+        Dim text As String = ""
         ' UTF-16 (index 3) is always decoded. Indexes 1-5 and 8 are decoded only when
         ' NotepadChecked is off. Everything else, including the message file (TxBx3 False), goes
         ' through LineInput with the system default code page.
@@ -202,7 +203,7 @@ Public Class Form1
 
             ' ReadLine drops line endings, so CRLF is re-added, including after the last line.
             Do While reader.Peek() <> -1
-                TextBoxName.Text += reader.ReadLine() + vbCrLf
+                text += reader.ReadLine() + vbCrLf
             Loop
 
             reader.Close()
@@ -210,10 +211,11 @@ Public Class Form1
             ' File number 1 is hard-coded, so no other file may be open on #1 at this point.
             FileOpen(1, filename, OpenMode.Input, OpenAccess.Read, OpenShare.LockRead)
             Do Until EOF(1)
-                TextBoxName.Text += LineInput(1) & vbCr & vbLf
+                text += LineInput(1) & vbCr & vbLf
             Loop
             FileClose(1)
         End If
+        TextBoxName.Text = text
 
     End Sub
 

@@ -134,6 +134,17 @@ Public Class Form1Tests
         okno.TextBox3.Text = ""
         okno.Button1.PerformClick()
         Assert.Equal("Dábelské ódy" & vbCrLf, okno.TextBox3.Text)
+
+        ' A file of 1000 lines reaches the window in seconds, whichever way it is read.
+        File.WriteAllBytes("dlouhy.txt", Encoding.GetEncoding(852).GetBytes(String.Concat(Enumerable.Repeat("Ďábelské ódy" & vbCrLf, 1000))))
+        okno.TextBox1.Text = "dlouhy.txt"
+        For Each vysledek As String() In {New String() {"iso1", "Dábelské ódy"}, New String() {"tex", "\v{D}\'abelsk\'e \'ody"}}
+            okno.ComboBox2.SelectedItem = vysledek(0)
+            Dim hodiny As Stopwatch = Stopwatch.StartNew()
+            okno.Button1.PerformClick()
+            Assert.InRange(hodiny.Elapsed.TotalSeconds, 0, 5)
+            Assert.Equal(String.Concat(Enumerable.Repeat(vysledek(1) & vbCrLf, 1000)), okno.TextBox3.Text)
+        Next
         okno.Close()
     End Sub
 
