@@ -10,7 +10,7 @@ Public Class Form1
         ' Mid is 1-based and LastIndexOf is 0-based, so +2 starts just past the last tab. For
         ' "frmtIn<Tab>1250" the tab is at index 6, so Mid starts at 8 and returns "1250". With no
         ' tab, -1 + 2 = 1 returns the whole line.
-        ExtractValue = Mid(InputStr, CType(InputStr.LastIndexOf(vbTab), Integer) + 2)
+        ExtractValue = Mid(InputStr, InputStr.LastIndexOf(vbTab) + 2)
     End Function
 
 
