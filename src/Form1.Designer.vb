@@ -1,9 +1,7 @@
 Partial Class Form1
 #Region " Windows Form Designer generated code "
 
-    'Form παραμένει στην λίστα δουλειών όταν αυτό ο διαχειριστής δουλειών
-    'Χρησιμοποηθεί για την αυτόματη εκκαθάριση των πόρων που έχει
-    'καταλάβει.
+    'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
             If Not (components Is Nothing) Then
